@@ -420,7 +420,7 @@ Partial Public Class main
         Me.main_layout.Controls.Add(Me.button_reload, 6, 0)
         Me.main_layout.Controls.Add(Me.connect_ip, 5, 1)
         Me.main_layout.Controls.Add(Me.Label263, 4, 1)
-        Me.main_layout.Controls.Add(Me.main_tab, 2, 2)
+        Me.main_layout.Controls.Add(Me.main_tab, 0, 2)
         Me.main_layout.Location = New System.Drawing.Point(12, 12)
         Me.main_layout.Name = "main_layout"
         Me.main_layout.RowCount = 3

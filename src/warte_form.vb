@@ -53,6 +53,8 @@ Public Class warte_form
         ' stays alive and is not restarted.
         If wait_worker_thread.IsAlive Then
         Else
+            ' A background thread does not keep the process alive when the window closes.
+            wait_worker_thread.IsBackground = True
             wait_worker_thread.Start()
         End If
     End Sub
