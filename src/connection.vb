@@ -104,6 +104,11 @@ Public Class connection
 
     End Sub
     Private Shared Sub timer_tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles timeout_timer.Tick
+        ' Mono starts no tick while a tick runs, yet the waits below need ticks to time out: so
+        ' the work runs as a posted call, outside the tick, where later ticks still reach it.
+        SynchronizationContext.Current.Post(AddressOf timer_work, Nothing)
+    End Sub
+    Private Shared Sub timer_work()
         ' Errors are handled before the controls are refreshed, so a failed link is shown as
         ' disconnected on the same tick.
         error_handler()
@@ -160,6 +165,9 @@ Public Class connection
 
                 Catch ex As Exception
                 End Try
+            Else
+                ' Idles while no link is up, so the thread needs no Suspend and Resume.
+                Thread.Sleep(10)
             End If
 
         End While
@@ -183,7 +191,7 @@ Public Class connection
             server.Connect(local_end_point)
             ' Eigene Daten herüber schieben
             If GetEthernetDataThread.IsAlive Then
-                GetEthernetDataThread.Resume()
+                ' Still running from an earlier link: it reads again once connected.
             Else
                 ' Empfangsthread starten
                 GetEthernetDataThread.Start()
@@ -201,7 +209,6 @@ Public Class connection
 
         Try
             send_uac5("exit" + vbCr)
-            GetEthernetDataThread.Suspend()
             server.Shutdown(SocketShutdown.Both)
             server.Close()
         Catch ex As Exception
@@ -452,8 +459,11 @@ Public Class connection
                 Return False
             End If
         ElseIf connection_type = connection_type_def.ethernet Then
+            ' The receive thread reads only while connected, so the state changes once "exit"
+            ' has had its answer.
+            Dim closed As Boolean = ethernet_disconnect()
             connection_state = connection_state_def.disconnected
-            If ethernet_disconnect() = False Then
+            If closed = False Then
                 Return False
             End If
         Else

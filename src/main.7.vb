@@ -18,6 +18,19 @@ Partial Public Class main
         comport_listbox.Items.Add("Ethernet")
     End Sub
 
+    Private Sub comport_listbox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles comport_listbox.SelectedIndexChanged
+        ' The "Ethernet" entry makes Connect use TCP; any other entry is a serial port.
+        If comport_listbox.SelectedItem = "Ethernet" Then
+            connection.set_connection_type(connection.connection_type_def.ethernet)
+        Else
+            connection.set_connection_type(connection.connection_type_def.serial)
+        End If
+    End Sub
+
+    Private Sub button_reload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button_reload.Click
+        load_comports()
+    End Sub
+
     Private Sub main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         load_comports()
         connection.setup_timer()

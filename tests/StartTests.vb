@@ -26,17 +26,18 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub close_after_a_notice_leaves_no_thread_that_keeps_the_program()
-        Ui.run(Sub(form)
-                   form.comport_listbox.Text = "/dev/uac5-missing"
-                   Ui.press(form.button_verbinden)
-                   Assert.True(warte_form.error_show)
-                   warte_form.OK_button_Click(Nothing, Nothing)
-
-                   form.Close()
-                   Assert.True(form.IsDisposed)
-                   Dim notice_thread = CType(GetType(warte_form).GetField("wait_worker_thread", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), Thread)
-                   Assert.True(notice_thread.IsBackground)
-               End Sub)
+    Public Sub close_disconnects_and_leaves_no_thread_that_keeps_the_program()
+        Using device As New StandIn
+            Ui.run(Sub(form)
+                       Ui.connect(form, device.port)
+                       form.Close()
+                       Assert.True(form.IsDisposed)
+                       Assert.True(device.received("exit"))
+                       ' The "Connecting" notice started this thread; a foreground one would keep
+                       ' the process alive.
+                       Dim notice_thread = CType(GetType(warte_form).GetField("wait_worker_thread", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), Thread)
+                       Assert.True(notice_thread.IsBackground)
+                   End Sub)
+        End Using
     End Sub
 End Class

@@ -4,6 +4,9 @@ Imports System.Threading
 Imports System.Windows.Forms
 Imports UAC5_Control
 
+' The tests share the one default form, so they run one after another.
+<Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Runs every test step on one thread, as the program runs on one: the default form that
 ''' connection.vb works on (My.Forms.main) and the link timer belong to the thread that made them.
@@ -64,6 +67,26 @@ Module Ui
     Public Sub press(ByVal button As Button)
         Xunit.Assert.True(wait_for(Function() button.Enabled), button.Name & " stays disabled")
         button.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Picks "Ethernet", points the form at the stand-in on this machine and presses Connect.
+    ''' </summary>
+    Public Sub connect(ByVal form As main, ByVal port As Integer)
+        form.comport_listbox.SelectedItem = "Ethernet"
+        Xunit.Assert.True(wait_for(Function() form.connect_ip.Enabled), "IP field stays disabled")
+        form.connect_ip.Text = "127.0.0.1"
+        form.connect_ip_port.Value = port
+        press(form.button_verbinden)
+    End Sub
+
+    ''' <summary>
+    ''' Chooses a serial port by name, listed here or not: the typed name stands with no entry
+    ''' selected.
+    ''' </summary>
+    Public Sub choose_serial(ByVal form As main, ByVal port As String)
+        form.comport_listbox.SelectedIndex = -1
+        form.comport_listbox.Text = port
     End Sub
 
     ''' <summary>
