@@ -459,8 +459,9 @@ Public Class connection
                 Return False
             End If
         ElseIf connection_type = connection_type_def.ethernet Then
-            ' The receive thread reads only while connected, so the state changes once "exit"
-            ' has had its answer.
+            connection_state = connection_state_def.disconnected
+            ' The receive thread reads only while connected, so the answer to "exit" is never
+            ' read: that timeout, or any other failed step, must not outlast the link.
             Dim closed As Boolean = ethernet_disconnect()
             connection_state = connection_state_def.disconnected
             If closed = False Then
