@@ -301,6 +301,34 @@ Partial Public Class main
         update_cmd_box(sequence_1_cmda, sequence_1_cmdb)
     End Sub
 
+    Private Sub sequence_2_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles sequence_2_cmda.SelectedIndexChanged
+        update_cmd_box(sequence_2_cmda, sequence_2_cmdb)
+    End Sub
+
+    Private Sub sequence_3_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles sequence_3_cmda.SelectedIndexChanged
+        update_cmd_box(sequence_3_cmda, sequence_3_cmdb)
+    End Sub
+
+    Private Sub sequence_4_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles sequence_4_cmda.SelectedIndexChanged
+        update_cmd_box(sequence_4_cmda, sequence_4_cmdb)
+    End Sub
+
+    Private Sub sequence_5_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles sequence_5_cmda.SelectedIndexChanged
+        update_cmd_box(sequence_5_cmda, sequence_5_cmdb)
+    End Sub
+
+    Private Sub sequence_6_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles sequence_6_cmda.SelectedIndexChanged
+        update_cmd_box(sequence_6_cmda, sequence_6_cmdb)
+    End Sub
+
+    Private Sub sequence_7_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles sequence_7_cmda.SelectedIndexChanged
+        update_cmd_box(sequence_7_cmda, sequence_7_cmdb)
+    End Sub
+
+    Private Sub sequence_8_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles sequence_8_cmda.SelectedIndexChanged
+        update_cmd_box(sequence_8_cmda, sequence_8_cmdb)
+    End Sub
+
     Private Sub inputmask_1_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles inputmask_1_cmda.SelectedIndexChanged
         update_cmd_box(inputmask_1_cmda, inputmask_1_cmdb)
     End Sub
@@ -311,5 +339,377 @@ Partial Public Class main
 
     Private Sub inputmask_3_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles inputmask_3_cmda.SelectedIndexChanged
         update_cmd_box(inputmask_3_cmda, inputmask_3_cmdb)
+    End Sub
+
+    Private Sub inputmask_4_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles inputmask_4_cmda.SelectedIndexChanged
+        update_cmd_box(inputmask_4_cmda, inputmask_4_cmdb)
+    End Sub
+
+    Private Sub inputmask_5_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles inputmask_5_cmda.SelectedIndexChanged
+        update_cmd_box(inputmask_5_cmda, inputmask_5_cmdb)
+    End Sub
+
+    Private Sub inputmask_6_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles inputmask_6_cmda.SelectedIndexChanged
+        update_cmd_box(inputmask_6_cmda, inputmask_6_cmdb)
+    End Sub
+
+    Private Sub inputmask_7_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles inputmask_7_cmda.SelectedIndexChanged
+        update_cmd_box(inputmask_7_cmda, inputmask_7_cmdb)
+    End Sub
+
+    Private Sub inputmask_8_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles inputmask_8_cmda.SelectedIndexChanged
+        update_cmd_box(inputmask_8_cmda, inputmask_8_cmdb)
+    End Sub
+
+    Private Sub inputmask_9_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles inputmask_9_cmda.SelectedIndexChanged
+        update_cmd_box(inputmask_9_cmda, inputmask_9_cmdb)
+    End Sub
+
+    Private Sub inputmask_10_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles inputmask_10_cmda.SelectedIndexChanged
+        update_cmd_box(inputmask_10_cmda, inputmask_10_cmdb)
+    End Sub
+
+    Private Sub inputmask_11_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles inputmask_11_cmda.SelectedIndexChanged
+        update_cmd_box(inputmask_11_cmda, inputmask_11_cmdb)
+    End Sub
+
+    Private Sub inputmask_12_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles inputmask_12_cmda.SelectedIndexChanged
+        update_cmd_box(inputmask_12_cmda, inputmask_12_cmdb)
+    End Sub
+
+    Private Sub inputmask_13_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles inputmask_13_cmda.SelectedIndexChanged
+        update_cmd_box(inputmask_13_cmda, inputmask_13_cmdb)
+    End Sub
+
+    Private Sub inputmask_14_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles inputmask_14_cmda.SelectedIndexChanged
+        update_cmd_box(inputmask_14_cmda, inputmask_14_cmdb)
+    End Sub
+
+    Private Sub inputmask_15_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles inputmask_15_cmda.SelectedIndexChanged
+        update_cmd_box(inputmask_15_cmda, inputmask_15_cmdb)
+    End Sub
+
+    Private Sub inputmask_16_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles inputmask_16_cmda.SelectedIndexChanged
+        update_cmd_box(inputmask_16_cmda, inputmask_16_cmdb)
+    End Sub
+
+    Private Sub script_1_step_1_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_1_step_1_cmda.SelectedIndexChanged
+        update_cmd_box(script_1_step_1_cmda, script_1_step_1_cmdb)
+    End Sub
+
+    Private Sub script_1_step_2_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_1_step_2_cmda.SelectedIndexChanged
+        update_cmd_box(script_1_step_2_cmda, script_1_step_2_cmdb)
+    End Sub
+
+    Private Sub script_1_step_3_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_1_step_3_cmda.SelectedIndexChanged
+        update_cmd_box(script_1_step_3_cmda, script_1_step_3_cmdb)
+    End Sub
+
+    Private Sub script_1_step_4_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_1_step_4_cmda.SelectedIndexChanged
+        update_cmd_box(script_1_step_4_cmda, script_1_step_4_cmdb)
+    End Sub
+
+    Private Sub script_1_step_5_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_1_step_5_cmda.SelectedIndexChanged
+        update_cmd_box(script_1_step_5_cmda, script_1_step_5_cmdb)
+    End Sub
+
+    Private Sub script_1_step_6_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_1_step_6_cmda.SelectedIndexChanged
+        update_cmd_box(script_1_step_6_cmda, script_1_step_6_cmdb)
+    End Sub
+
+    Private Sub script_1_step_7_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_1_step_7_cmda.SelectedIndexChanged
+        update_cmd_box(script_1_step_7_cmda, script_1_step_7_cmdb)
+    End Sub
+
+    Private Sub script_1_step_8_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_1_step_8_cmda.SelectedIndexChanged
+        update_cmd_box(script_1_step_8_cmda, script_1_step_8_cmdb)
+    End Sub
+
+    Private Sub script_1_step_9_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_1_step_9_cmda.SelectedIndexChanged
+        update_cmd_box(script_1_step_9_cmda, script_1_step_9_cmdb)
+    End Sub
+
+    Private Sub script_1_step_10_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_1_step_10_cmda.SelectedIndexChanged
+        update_cmd_box(script_1_step_10_cmda, script_1_step_10_cmdb)
+    End Sub
+
+    Private Sub script_2_step_1_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_2_step_1_cmda.SelectedIndexChanged
+        update_cmd_box(script_2_step_1_cmda, script_2_step_1_cmdb)
+    End Sub
+
+    Private Sub script_2_step_2_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_2_step_2_cmda.SelectedIndexChanged
+        update_cmd_box(script_2_step_2_cmda, script_2_step_2_cmdb)
+    End Sub
+
+    Private Sub script_2_step_3_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_2_step_3_cmda.SelectedIndexChanged
+        update_cmd_box(script_2_step_3_cmda, script_2_step_3_cmdb)
+    End Sub
+
+    Private Sub script_2_step_4_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_2_step_4_cmda.SelectedIndexChanged
+        update_cmd_box(script_2_step_4_cmda, script_2_step_4_cmdb)
+    End Sub
+
+    Private Sub script_2_step_5_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_2_step_5_cmda.SelectedIndexChanged
+        update_cmd_box(script_2_step_5_cmda, script_2_step_5_cmdb)
+    End Sub
+
+    Private Sub script_2_step_6_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_2_step_6_cmda.SelectedIndexChanged
+        update_cmd_box(script_2_step_6_cmda, script_2_step_6_cmdb)
+    End Sub
+
+    Private Sub script_2_step_7_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_2_step_7_cmda.SelectedIndexChanged
+        update_cmd_box(script_2_step_7_cmda, script_2_step_7_cmdb)
+    End Sub
+
+    Private Sub script_2_step_8_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_2_step_8_cmda.SelectedIndexChanged
+        update_cmd_box(script_2_step_8_cmda, script_2_step_8_cmdb)
+    End Sub
+
+    Private Sub script_2_step_9_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_2_step_9_cmda.SelectedIndexChanged
+        update_cmd_box(script_2_step_9_cmda, script_2_step_9_cmdb)
+    End Sub
+
+    Private Sub script_2_step_10_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_2_step_10_cmda.SelectedIndexChanged
+        update_cmd_box(script_2_step_10_cmda, script_2_step_10_cmdb)
+    End Sub
+
+    Private Sub script_3_step_1_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_3_step_1_cmda.SelectedIndexChanged
+        update_cmd_box(script_3_step_1_cmda, script_3_step_1_cmdb)
+    End Sub
+
+    Private Sub script_3_step_2_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_3_step_2_cmda.SelectedIndexChanged
+        update_cmd_box(script_3_step_2_cmda, script_3_step_2_cmdb)
+    End Sub
+
+    Private Sub script_3_step_3_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_3_step_3_cmda.SelectedIndexChanged
+        update_cmd_box(script_3_step_3_cmda, script_3_step_3_cmdb)
+    End Sub
+
+    Private Sub script_3_step_4_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_3_step_4_cmda.SelectedIndexChanged
+        update_cmd_box(script_3_step_4_cmda, script_3_step_4_cmdb)
+    End Sub
+
+    Private Sub script_3_step_5_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_3_step_5_cmda.SelectedIndexChanged
+        update_cmd_box(script_3_step_5_cmda, script_3_step_5_cmdb)
+    End Sub
+
+    Private Sub script_3_step_6_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_3_step_6_cmda.SelectedIndexChanged
+        update_cmd_box(script_3_step_6_cmda, script_3_step_6_cmdb)
+    End Sub
+
+    Private Sub script_3_step_7_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_3_step_7_cmda.SelectedIndexChanged
+        update_cmd_box(script_3_step_7_cmda, script_3_step_7_cmdb)
+    End Sub
+
+    Private Sub script_3_step_8_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_3_step_8_cmda.SelectedIndexChanged
+        update_cmd_box(script_3_step_8_cmda, script_3_step_8_cmdb)
+    End Sub
+
+    Private Sub script_3_step_9_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_3_step_9_cmda.SelectedIndexChanged
+        update_cmd_box(script_3_step_9_cmda, script_3_step_9_cmdb)
+    End Sub
+
+    Private Sub script_3_step_10_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_3_step_10_cmda.SelectedIndexChanged
+        update_cmd_box(script_3_step_10_cmda, script_3_step_10_cmdb)
+    End Sub
+
+    Private Sub script_4_step_1_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_4_step_1_cmda.SelectedIndexChanged
+        update_cmd_box(script_4_step_1_cmda, script_4_step_1_cmdb)
+    End Sub
+
+    Private Sub script_4_step_2_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_4_step_2_cmda.SelectedIndexChanged
+        update_cmd_box(script_4_step_2_cmda, script_4_step_2_cmdb)
+    End Sub
+
+    Private Sub script_4_step_3_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_4_step_3_cmda.SelectedIndexChanged
+        update_cmd_box(script_4_step_3_cmda, script_4_step_3_cmdb)
+    End Sub
+
+    Private Sub script_4_step_4_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_4_step_4_cmda.SelectedIndexChanged
+        update_cmd_box(script_4_step_4_cmda, script_4_step_4_cmdb)
+    End Sub
+
+    Private Sub script_4_step_5_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_4_step_5_cmda.SelectedIndexChanged
+        update_cmd_box(script_4_step_5_cmda, script_4_step_5_cmdb)
+    End Sub
+
+    Private Sub script_4_step_6_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_4_step_6_cmda.SelectedIndexChanged
+        update_cmd_box(script_4_step_6_cmda, script_4_step_6_cmdb)
+    End Sub
+
+    Private Sub script_4_step_7_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_4_step_7_cmda.SelectedIndexChanged
+        update_cmd_box(script_4_step_7_cmda, script_4_step_7_cmdb)
+    End Sub
+
+    Private Sub script_4_step_8_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_4_step_8_cmda.SelectedIndexChanged
+        update_cmd_box(script_4_step_8_cmda, script_4_step_8_cmdb)
+    End Sub
+
+    Private Sub script_4_step_9_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_4_step_9_cmda.SelectedIndexChanged
+        update_cmd_box(script_4_step_9_cmda, script_4_step_9_cmdb)
+    End Sub
+
+    Private Sub script_4_step_10_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_4_step_10_cmda.SelectedIndexChanged
+        update_cmd_box(script_4_step_10_cmda, script_4_step_10_cmdb)
+    End Sub
+
+    Private Sub script_5_step_1_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_5_step_1_cmda.SelectedIndexChanged
+        update_cmd_box(script_5_step_1_cmda, script_5_step_1_cmdb)
+    End Sub
+
+    Private Sub script_5_step_2_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_5_step_2_cmda.SelectedIndexChanged
+        update_cmd_box(script_5_step_2_cmda, script_5_step_2_cmdb)
+    End Sub
+
+    Private Sub script_5_step_3_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_5_step_3_cmda.SelectedIndexChanged
+        update_cmd_box(script_5_step_3_cmda, script_5_step_3_cmdb)
+    End Sub
+
+    Private Sub script_5_step_4_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_5_step_4_cmda.SelectedIndexChanged
+        update_cmd_box(script_5_step_4_cmda, script_5_step_4_cmdb)
+    End Sub
+
+    Private Sub script_5_step_5_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_5_step_5_cmda.SelectedIndexChanged
+        update_cmd_box(script_5_step_5_cmda, script_5_step_5_cmdb)
+    End Sub
+
+    Private Sub script_5_step_6_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_5_step_6_cmda.SelectedIndexChanged
+        update_cmd_box(script_5_step_6_cmda, script_5_step_6_cmdb)
+    End Sub
+
+    Private Sub script_5_step_7_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_5_step_7_cmda.SelectedIndexChanged
+        update_cmd_box(script_5_step_7_cmda, script_5_step_7_cmdb)
+    End Sub
+
+    Private Sub script_5_step_8_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_5_step_8_cmda.SelectedIndexChanged
+        update_cmd_box(script_5_step_8_cmda, script_5_step_8_cmdb)
+    End Sub
+
+    Private Sub script_5_step_9_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_5_step_9_cmda.SelectedIndexChanged
+        update_cmd_box(script_5_step_9_cmda, script_5_step_9_cmdb)
+    End Sub
+
+    Private Sub script_5_step_10_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_5_step_10_cmda.SelectedIndexChanged
+        update_cmd_box(script_5_step_10_cmda, script_5_step_10_cmdb)
+    End Sub
+
+    Private Sub script_6_step_1_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_6_step_1_cmda.SelectedIndexChanged
+        update_cmd_box(script_6_step_1_cmda, script_6_step_1_cmdb)
+    End Sub
+
+    Private Sub script_6_step_2_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_6_step_2_cmda.SelectedIndexChanged
+        update_cmd_box(script_6_step_2_cmda, script_6_step_2_cmdb)
+    End Sub
+
+    Private Sub script_6_step_3_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_6_step_3_cmda.SelectedIndexChanged
+        update_cmd_box(script_6_step_3_cmda, script_6_step_3_cmdb)
+    End Sub
+
+    Private Sub script_6_step_4_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_6_step_4_cmda.SelectedIndexChanged
+        update_cmd_box(script_6_step_4_cmda, script_6_step_4_cmdb)
+    End Sub
+
+    Private Sub script_6_step_5_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_6_step_5_cmda.SelectedIndexChanged
+        update_cmd_box(script_6_step_5_cmda, script_6_step_5_cmdb)
+    End Sub
+
+    Private Sub script_6_step_6_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_6_step_6_cmda.SelectedIndexChanged
+        update_cmd_box(script_6_step_6_cmda, script_6_step_6_cmdb)
+    End Sub
+
+    Private Sub script_6_step_7_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_6_step_7_cmda.SelectedIndexChanged
+        update_cmd_box(script_6_step_7_cmda, script_6_step_7_cmdb)
+    End Sub
+
+    Private Sub script_6_step_8_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_6_step_8_cmda.SelectedIndexChanged
+        update_cmd_box(script_6_step_8_cmda, script_6_step_8_cmdb)
+    End Sub
+
+    Private Sub script_6_step_9_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_6_step_9_cmda.SelectedIndexChanged
+        update_cmd_box(script_6_step_9_cmda, script_6_step_9_cmdb)
+    End Sub
+
+    Private Sub script_6_step_10_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_6_step_10_cmda.SelectedIndexChanged
+        update_cmd_box(script_6_step_10_cmda, script_6_step_10_cmdb)
+    End Sub
+
+    Private Sub script_7_step_1_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_7_step_1_cmda.SelectedIndexChanged
+        update_cmd_box(script_7_step_1_cmda, script_7_step_1_cmdb)
+    End Sub
+
+    Private Sub script_7_step_2_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_7_step_2_cmda.SelectedIndexChanged
+        update_cmd_box(script_7_step_2_cmda, script_7_step_2_cmdb)
+    End Sub
+
+    Private Sub script_7_step_3_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_7_step_3_cmda.SelectedIndexChanged
+        update_cmd_box(script_7_step_3_cmda, script_7_step_3_cmdb)
+    End Sub
+
+    Private Sub script_7_step_4_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_7_step_4_cmda.SelectedIndexChanged
+        update_cmd_box(script_7_step_4_cmda, script_7_step_4_cmdb)
+    End Sub
+
+    Private Sub script_7_step_5_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_7_step_5_cmda.SelectedIndexChanged
+        update_cmd_box(script_7_step_5_cmda, script_7_step_5_cmdb)
+    End Sub
+
+    Private Sub script_7_step_6_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_7_step_6_cmda.SelectedIndexChanged
+        update_cmd_box(script_7_step_6_cmda, script_7_step_6_cmdb)
+    End Sub
+
+    Private Sub script_7_step_7_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_7_step_7_cmda.SelectedIndexChanged
+        update_cmd_box(script_7_step_7_cmda, script_7_step_7_cmdb)
+    End Sub
+
+    Private Sub script_7_step_8_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_7_step_8_cmda.SelectedIndexChanged
+        update_cmd_box(script_7_step_8_cmda, script_7_step_8_cmdb)
+    End Sub
+
+    Private Sub script_7_step_9_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_7_step_9_cmda.SelectedIndexChanged
+        update_cmd_box(script_7_step_9_cmda, script_7_step_9_cmdb)
+    End Sub
+
+    Private Sub script_7_step_10_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_7_step_10_cmda.SelectedIndexChanged
+        update_cmd_box(script_7_step_10_cmda, script_7_step_10_cmdb)
+    End Sub
+
+    Private Sub script_8_step_1_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_8_step_1_cmda.SelectedIndexChanged
+        update_cmd_box(script_8_step_1_cmda, script_8_step_1_cmdb)
+    End Sub
+
+    Private Sub script_8_step_2_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_8_step_2_cmda.SelectedIndexChanged
+        update_cmd_box(script_8_step_2_cmda, script_8_step_2_cmdb)
+    End Sub
+
+    Private Sub script_8_step_3_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_8_step_3_cmda.SelectedIndexChanged
+        update_cmd_box(script_8_step_3_cmda, script_8_step_3_cmdb)
+    End Sub
+
+    Private Sub script_8_step_4_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_8_step_4_cmda.SelectedIndexChanged
+        update_cmd_box(script_8_step_4_cmda, script_8_step_4_cmdb)
+    End Sub
+
+    Private Sub script_8_step_5_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_8_step_5_cmda.SelectedIndexChanged
+        update_cmd_box(script_8_step_5_cmda, script_8_step_5_cmdb)
+    End Sub
+
+    Private Sub script_8_step_6_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_8_step_6_cmda.SelectedIndexChanged
+        update_cmd_box(script_8_step_6_cmda, script_8_step_6_cmdb)
+    End Sub
+
+    Private Sub script_8_step_7_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_8_step_7_cmda.SelectedIndexChanged
+        update_cmd_box(script_8_step_7_cmda, script_8_step_7_cmdb)
+    End Sub
+
+    Private Sub script_8_step_8_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_8_step_8_cmda.SelectedIndexChanged
+        update_cmd_box(script_8_step_8_cmda, script_8_step_8_cmdb)
+    End Sub
+
+    Private Sub script_8_step_9_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_8_step_9_cmda.SelectedIndexChanged
+        update_cmd_box(script_8_step_9_cmda, script_8_step_9_cmdb)
+    End Sub
+
+    Private Sub script_8_step_10_cmda_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles script_8_step_10_cmda.SelectedIndexChanged
+        update_cmd_box(script_8_step_10_cmda, script_8_step_10_cmdb)
     End Sub
 End Class

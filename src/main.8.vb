@@ -1150,22 +1150,19 @@ Partial Public Class main
             ' day mask further on in field 3.
             sequence_1_start_stunde.Value = data(0)
             sequence_1_start_minute.Value = data(1)
-            ' The sequence day flags come from the fourth reply field, not the third, and their
-            ' array order runs the other way from the timetrigger flags. Index 6 is Monday and
-            ' index 0 is Sunday, while index 7 is still the active flag. Copying the trigger
-            ' mapping here would move every day to the wrong checkbox.
+            ' The sequence day flags come from the fourth reply field, not the third, in the same
+            ' order as the timetrigger flags: index 0 is Monday through index 6 Sunday, and index
+            ' 7 is the active flag.
             s = decode_week_mask(data(3))
 
-            ' Index 7 is the active flag in both layouts. Only the seven day positions are
-            ' reversed against the timetriggers.
             sequence_1_aktiv.Checked = s(7)
-            sequence_1_montag.Checked = s(6)
-            sequence_1_dienstag.Checked = s(5)
-            sequence_1_mittwoch.Checked = s(4)
+            sequence_1_montag.Checked = s(0)
+            sequence_1_dienstag.Checked = s(1)
+            sequence_1_mittwoch.Checked = s(2)
             sequence_1_donnerstag.Checked = s(3)
-            sequence_1_freitag.Checked = s(2)
-            sequence_1_samstag.Checked = s(1)
-            sequence_1_sonntag.Checked = s(0)
+            sequence_1_freitag.Checked = s(4)
+            sequence_1_samstag.Checked = s(5)
+            sequence_1_sonntag.Checked = s(6)
 
 
             data = connection.read_uac5("read sequence 0 stop")
@@ -1202,15 +1199,15 @@ Partial Public Class main
             sequence_2_start_minute.Value = data(1)
             s = decode_week_mask(data(3))
 
-            ' Reversed day order as in sequence 1: index 6 is Monday and index 0 is Sunday.
+            ' Same day order as sequence 1: index 0 is Monday and index 6 is Sunday.
             sequence_2_aktiv.Checked = s(7)
-            sequence_2_montag.Checked = s(6)
-            sequence_2_dienstag.Checked = s(5)
-            sequence_2_mittwoch.Checked = s(4)
+            sequence_2_montag.Checked = s(0)
+            sequence_2_dienstag.Checked = s(1)
+            sequence_2_mittwoch.Checked = s(2)
             sequence_2_donnerstag.Checked = s(3)
-            sequence_2_freitag.Checked = s(2)
-            sequence_2_samstag.Checked = s(1)
-            sequence_2_sonntag.Checked = s(0)
+            sequence_2_freitag.Checked = s(4)
+            sequence_2_samstag.Checked = s(5)
+            sequence_2_sonntag.Checked = s(6)
 
 
             data = connection.read_uac5("read sequence 1 stop")
@@ -1241,15 +1238,15 @@ Partial Public Class main
             sequence_3_start_minute.Value = data(1)
             s = decode_week_mask(data(3))
 
-            ' Reversed day order as in sequence 1: index 6 is Monday and index 0 is Sunday.
+            ' Same day order as sequence 1: index 0 is Monday and index 6 is Sunday.
             sequence_3_aktiv.Checked = s(7)
-            sequence_3_montag.Checked = s(6)
-            sequence_3_dienstag.Checked = s(5)
-            sequence_3_mittwoch.Checked = s(4)
+            sequence_3_montag.Checked = s(0)
+            sequence_3_dienstag.Checked = s(1)
+            sequence_3_mittwoch.Checked = s(2)
             sequence_3_donnerstag.Checked = s(3)
-            sequence_3_freitag.Checked = s(2)
-            sequence_3_samstag.Checked = s(1)
-            sequence_3_sonntag.Checked = s(0)
+            sequence_3_freitag.Checked = s(4)
+            sequence_3_samstag.Checked = s(5)
+            sequence_3_sonntag.Checked = s(6)
 
 
             data = connection.read_uac5("read sequence 2 stop")
@@ -1280,15 +1277,15 @@ Partial Public Class main
             sequence_4_start_minute.Value = data(1)
             s = decode_week_mask(data(3))
 
-            ' Reversed day order as in sequence 1: index 6 is Monday and index 0 is Sunday.
+            ' Same day order as sequence 1: index 0 is Monday and index 6 is Sunday.
             sequence_4_aktiv.Checked = s(7)
-            sequence_4_montag.Checked = s(6)
-            sequence_4_dienstag.Checked = s(5)
-            sequence_4_mittwoch.Checked = s(4)
+            sequence_4_montag.Checked = s(0)
+            sequence_4_dienstag.Checked = s(1)
+            sequence_4_mittwoch.Checked = s(2)
             sequence_4_donnerstag.Checked = s(3)
-            sequence_4_freitag.Checked = s(2)
-            sequence_4_samstag.Checked = s(1)
-            sequence_4_sonntag.Checked = s(0)
+            sequence_4_freitag.Checked = s(4)
+            sequence_4_samstag.Checked = s(5)
+            sequence_4_sonntag.Checked = s(6)
 
 
             data = connection.read_uac5("read sequence 3 stop")
@@ -1319,15 +1316,15 @@ Partial Public Class main
             sequence_5_start_minute.Value = data(1)
             s = decode_week_mask(data(3))
 
-            ' Reversed day order as in sequence 1: index 6 is Monday and index 0 is Sunday.
+            ' Same day order as sequence 1: index 0 is Monday and index 6 is Sunday.
             sequence_5_aktiv.Checked = s(7)
-            sequence_5_montag.Checked = s(6)
-            sequence_5_dienstag.Checked = s(5)
-            sequence_5_mittwoch.Checked = s(4)
+            sequence_5_montag.Checked = s(0)
+            sequence_5_dienstag.Checked = s(1)
+            sequence_5_mittwoch.Checked = s(2)
             sequence_5_donnerstag.Checked = s(3)
-            sequence_5_freitag.Checked = s(2)
-            sequence_5_samstag.Checked = s(1)
-            sequence_5_sonntag.Checked = s(0)
+            sequence_5_freitag.Checked = s(4)
+            sequence_5_samstag.Checked = s(5)
+            sequence_5_sonntag.Checked = s(6)
 
 
             data = connection.read_uac5("read sequence 4 stop")
@@ -1358,15 +1355,15 @@ Partial Public Class main
             sequence_6_start_minute.Value = data(1)
             s = decode_week_mask(data(3))
 
-            ' Reversed day order as in sequence 1: index 6 is Monday and index 0 is Sunday.
+            ' Same day order as sequence 1: index 0 is Monday and index 6 is Sunday.
             sequence_6_aktiv.Checked = s(7)
-            sequence_6_montag.Checked = s(6)
-            sequence_6_dienstag.Checked = s(5)
-            sequence_6_mittwoch.Checked = s(4)
+            sequence_6_montag.Checked = s(0)
+            sequence_6_dienstag.Checked = s(1)
+            sequence_6_mittwoch.Checked = s(2)
             sequence_6_donnerstag.Checked = s(3)
-            sequence_6_freitag.Checked = s(2)
-            sequence_6_samstag.Checked = s(1)
-            sequence_6_sonntag.Checked = s(0)
+            sequence_6_freitag.Checked = s(4)
+            sequence_6_samstag.Checked = s(5)
+            sequence_6_sonntag.Checked = s(6)
 
 
             data = connection.read_uac5("read sequence 5 stop")
@@ -1398,15 +1395,15 @@ Partial Public Class main
             sequence_7_start_minute.Value = data(1)
             s = decode_week_mask(data(3))
 
-            ' Reversed day order as in sequence 1: index 6 is Monday and index 0 is Sunday.
+            ' Same day order as sequence 1: index 0 is Monday and index 6 is Sunday.
             sequence_7_aktiv.Checked = s(7)
-            sequence_7_montag.Checked = s(6)
-            sequence_7_dienstag.Checked = s(5)
-            sequence_7_mittwoch.Checked = s(4)
+            sequence_7_montag.Checked = s(0)
+            sequence_7_dienstag.Checked = s(1)
+            sequence_7_mittwoch.Checked = s(2)
             sequence_7_donnerstag.Checked = s(3)
-            sequence_7_freitag.Checked = s(2)
-            sequence_7_samstag.Checked = s(1)
-            sequence_7_sonntag.Checked = s(0)
+            sequence_7_freitag.Checked = s(4)
+            sequence_7_samstag.Checked = s(5)
+            sequence_7_sonntag.Checked = s(6)
 
 
             data = connection.read_uac5("read sequence 6 stop")
@@ -1437,15 +1434,15 @@ Partial Public Class main
             sequence_8_start_minute.Value = data(1)
             s = decode_week_mask(data(3))
 
-            ' Reversed day order as in sequence 1: index 6 is Monday and index 0 is Sunday.
+            ' Same day order as sequence 1: index 0 is Monday and index 6 is Sunday.
             sequence_8_aktiv.Checked = s(7)
-            sequence_8_montag.Checked = s(6)
-            sequence_8_dienstag.Checked = s(5)
-            sequence_8_mittwoch.Checked = s(4)
+            sequence_8_montag.Checked = s(0)
+            sequence_8_dienstag.Checked = s(1)
+            sequence_8_mittwoch.Checked = s(2)
             sequence_8_donnerstag.Checked = s(3)
-            sequence_8_freitag.Checked = s(2)
-            sequence_8_samstag.Checked = s(1)
-            sequence_8_sonntag.Checked = s(0)
+            sequence_8_freitag.Checked = s(4)
+            sequence_8_samstag.Checked = s(5)
+            sequence_8_sonntag.Checked = s(6)
 
 
             data = connection.read_uac5("read sequence 7 stop")

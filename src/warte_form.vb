@@ -32,6 +32,10 @@ Public Class warte_form
                 My.Forms.warte_form.Show()
             Else
                 My.Forms.warte_form.Hide()
+                ' Hidden, it reads no window events: under Mono this thread would take the events
+                ' that the main window waits for while it scrolls, and the main window would hang.
+                Thread.Sleep(10)
+                Continue While
             End If
             ' Keeps the window painting and lets OK clicks reach the handler.
             Application.DoEvents()
