@@ -13,7 +13,7 @@ Public Class StandIn
     Private ReadOnly device As New Process
 
     Public Sub New()
-        device.StartInfo = New ProcessStartInfo("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "UAC5Device.exe") & """ " & port) With {
+        device.StartInfo = New ProcessStartInfo("mono", """" & IO.Path.Combine(IO.Path.GetDirectoryName(GetType(StandIn).Assembly.Location), "UAC5Device.exe") & """ " & port) With {
             .UseShellExecute = False, .RedirectStandardOutput = True}
         AddHandler device.OutputDataReceived, Sub(sender, e)
                                                   SyncLock lines
