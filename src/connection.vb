@@ -40,6 +40,7 @@ Public Class connection
 
     'Ethernet UAC5
     Private Shared ethernet_rx_buffer As String
+    Private Shared ethernet_rx_lock As New Object
     Private Shared new_ethernet_data As Boolean
     Private Shared server As Socket
 
@@ -48,6 +49,7 @@ Public Class connection
 
     'RS232 UAC5
     Private Shared serial_rx_buffer As String
+    Private Shared serial_rx_lock As New Object
     Private Shared new_serial_data As Boolean
 
     Private Shared WithEvents serial_port As New SerialPort
@@ -161,7 +163,9 @@ Public Class connection
                     bytesRead = server.Receive(buffer)
 
                     ' Parse bytesRead into string
-                    ethernet_rx_buffer = ethernet_rx_buffer + System.Text.Encoding.ASCII.GetString(buffer, 0, bytesRead)
+                    SyncLock ethernet_rx_lock
+                        ethernet_rx_buffer = ethernet_rx_buffer + System.Text.Encoding.ASCII.GetString(buffer, 0, bytesRead)
+                    End SyncLock
 
                 Catch ex As Exception
                 End Try
@@ -200,6 +204,7 @@ Public Class connection
             End If
 
         Catch ex As Exception
+            server.Close()
             connection_state = connection_state_def.fault
             Return False
         End Try
@@ -209,6 +214,9 @@ Public Class connection
 
         Try
             send_uac5("exit" + vbCr)
+            ' The receive thread reads only while connected, so the answer to "exit" is never
+            ' read: that timeout must not outlast the link.
+            connection_state = connection_state_def.disconnected
             server.Shutdown(SocketShutdown.Both)
             server.Close()
         Catch ex As Exception
@@ -225,7 +233,9 @@ Public Class connection
         Try
             ' Cleared before sending, so a reply left over from an earlier command is not
             ' taken as the answer.
-            ethernet_rx_buffer = ""
+            SyncLock ethernet_rx_lock
+                ethernet_rx_buffer = ""
+            End SyncLock
             server.Send(System.Text.Encoding.ASCII.GetBytes(data_to_send))
 
             timeout_counter = 0
@@ -268,7 +278,9 @@ Public Class connection
     Public Shared Function uac5_ethernet_write(ByVal data_to_send As String) As Boolean
 
         Try
-            ethernet_rx_buffer = ""
+            SyncLock ethernet_rx_lock
+                ethernet_rx_buffer = ""
+            End SyncLock
             server.Send(System.Text.Encoding.ASCII.GetBytes(data_to_send))
 
             timeout_counter = 0
@@ -330,7 +342,9 @@ Public Class connection
         Dim tmp_string() As String = {"", "", "", "", "", "", "", "", ""}
 
         Try
-            serial_rx_buffer = ""
+            SyncLock serial_rx_lock
+                serial_rx_buffer = ""
+            End SyncLock
             serial_port.Write(data_to_send)
             Console.WriteLine("Serial Read tx Data={0}", data_to_send)
 
@@ -367,7 +381,9 @@ Public Class connection
     Public Shared Function uac5_serial_write(ByVal data_to_send As String) As Boolean
 
         Try
-            serial_rx_buffer = ""
+            SyncLock serial_rx_lock
+                serial_rx_buffer = ""
+            End SyncLock
             serial_port.Write(data_to_send)
             Console.WriteLine("Serial SEND Data={0}", data_to_send)
             timeout_counter = 0
@@ -397,7 +413,9 @@ Public Class connection
     Public Shared Sub serielle_DataReceived(ByVal sender As Object, ByVal e As SerialDataReceivedEventArgs) Handles serial_port.DataReceived
         ' Runs on a SerialPort worker thread and appends whatever has arrived. The read and
         ' write loops poll this buffer.
-        serial_rx_buffer = serial_rx_buffer + serial_port.ReadExisting()
+        SyncLock serial_rx_lock
+            serial_rx_buffer = serial_rx_buffer + serial_port.ReadExisting()
+        End SyncLock
     End Sub
 
     ' Gemeinsame UAC5 Funktionen
@@ -460,17 +478,13 @@ Public Class connection
             End If
         ElseIf connection_type = connection_type_def.ethernet Then
             connection_state = connection_state_def.disconnected
-            ' The receive thread reads only while connected, so the answer to "exit" is never
-            ' read: that timeout, or any other failed step, must not outlast the link.
-            Dim closed As Boolean = ethernet_disconnect()
-            connection_state = connection_state_def.disconnected
-            If closed = False Then
+            If ethernet_disconnect() = False Then
                 Return False
             End If
         Else
         End If
 
-        Return False
+        Return True
     End Function
     Public Shared Function connect_uac5() As Boolean
 

@@ -48,6 +48,18 @@ Public Class LinkTests
                        Assert.True(Ui.wait_for(Function() Not form.connect_ip.Enabled))
                    End Sub)
         End Using
+
+        ' A device that is gone answers no exit: the link still ends as not connected.
+        Dim gone As New StandIn
+        Ui.run(Sub(form)
+                   Ui.connect(form, gone.port)
+                   gone.Dispose()
+                   Ui.press(form.button_trennen)
+                   Dim settled As Date = Now.AddSeconds(0.5)
+                   Ui.wait_for(Function() Now > settled)
+                   Ui.choose_serial(form, "/dev/ttyS0")
+                   Assert.True(Ui.wait_for(Function() Not form.connect_ip.Enabled))
+               End Sub)
     End Sub
 
     <Fact>
