@@ -517,7 +517,7 @@ Partial Class main
         '
         Me.port.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.port.Location = New System.Drawing.Point(73, 95)
-        Me.port.Maximum = New Decimal(New Integer() {65536, 0, 0, 0})
+        Me.port.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
         Me.port.Name = "port"
         Me.port.Size = New System.Drawing.Size(44, 20)
         Me.port.TabIndex = 16
