@@ -490,7 +490,7 @@ Partial Public Class main
         Me.connect_ip_port.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.connect_ip_port.Enabled = False
         Me.connect_ip_port.Location = New System.Drawing.Point(519, 35)
-        Me.connect_ip_port.Maximum = New Decimal(New Integer() {65536, 0, 0, 0})
+        Me.connect_ip_port.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
         Me.connect_ip_port.Name = "connect_ip_port"
         Me.connect_ip_port.Size = New System.Drawing.Size(94, 20)
         Me.connect_ip_port.TabIndex = 7
