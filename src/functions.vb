@@ -83,8 +83,7 @@ Public Class functions
 
     Public Shared Function to_integer(ByVal Low_byte As Byte, ByVal High_byte As Byte)
         ' For example, low 44 and high 1 give 300.
-        Dim value = High_byte * 256 + Low_byte
-        Return value
+        Return High_byte * 256 + Low_byte
     End Function
 
     Public Shared Function LoByte(ByVal intInput As Integer) As Byte
@@ -97,41 +96,34 @@ Public Class functions
 
     'BoxNr,Sekunden,Minuten,Stunden 
     Public Shared Function get_hour(ByVal low_byte As Byte, ByVal high_byte As Byte) As Integer
-        Dim stunden As Integer = (to_integer(low_byte, high_byte) \ 4) \ 60 \ 60
-        Return stunden
+        Return (to_integer(low_byte, high_byte) \ 4) \ 60 \ 60
     End Function
     Public Shared Function get_minute(ByVal low_byte As Byte, ByVal high_byte As Byte) As Integer
         ' Subtracting whole hours leaves the minutes within the current hour: 14460 gives 60 - 60
         ' = 0.
-        Dim minute As Integer = ((to_integer(low_byte, high_byte) \ 4) \ 60) - ((((to_integer(low_byte, high_byte) \ 4) \ 60) \ 60) * 60)
-        Return minute
+        Return ((to_integer(low_byte, high_byte) \ 4) \ 60) - ((((to_integer(low_byte, high_byte) \ 4) \ 60) \ 60) * 60)
     End Function
     Public Shared Function get_second(ByVal low_byte As Byte, ByVal high_byte As Byte)
         ' The division by 4 drops any leftover quarter second before taking the remainder.
-        Dim sekundne = ((to_integer(low_byte, high_byte) \ 4) Mod 60)
-        Return sekundne
+        Return ((to_integer(low_byte, high_byte) \ 4) Mod 60)
     End Function
 
     Public Shared Function get_seq_lowbyte(ByRef minuten As Byte, ByVal sekunden As Byte)
         ' With at most 255 minutes and 255 seconds the total is 62220, which still fits in 16
         ' bits.
-        Dim low_byte = LoByte(((CInt(minuten) * 60) + CInt(sekunden)) * 4)
-        Return low_byte
+        Return LoByte(((minuten * 60) + sekunden) * 4)
     End Function
     Public Shared Function get_seq_highbyte(ByRef minuten As Byte, ByVal sekunden As Byte)
-        Dim high_byte = HiByte(((CInt(minuten) * 60) + CInt(sekunden)) * 4)
-        Return high_byte
+        Return HiByte(((minuten * 60) + sekunden) * 4)
     End Function
 
     Public Shared Function get_sequence_lowbyte(ByRef stunden As Byte, ByRef minuten As Byte, ByVal sekunden As Byte)
         ' The counter counts quarter seconds, so 1 h 0 min 15 s gives 3615 * 4 = 14460 (high 56,
         ' low 124). Anything above 65535 keeps only its low 16 bits, which caps the time at 4 h 33
         ' min 3 s.
-        Dim low_byte = LoByte((((CInt(stunden) * 60) * 60) + (CInt(minuten) * 60) + CInt(sekunden)) * 4)
-        Return low_byte
+        Return LoByte((((stunden * 60) * 60) + (minuten * 60) + sekunden) * 4)
     End Function
     Public Shared Function get_sequence_highbyte(ByRef stunden As Byte, ByRef minuten As Byte, ByVal sekunden As Byte)
-        Dim high_byte = HiByte((((CInt(stunden) * 60) * 60) + (CInt(minuten) * 60) + CInt(sekunden)) * 4)
-        Return high_byte
+        Return HiByte((((stunden * 60) * 60) + (minuten * 60) + sekunden) * 4)
     End Function
 End Class
