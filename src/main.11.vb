@@ -151,8 +151,7 @@ Partial Public Class main
         If (samstag.checked = True) Then mask = mask + &H20
         If (sonntag.checked = True) Then mask = mask + &H40
 
-        Dim returnvalue As Byte = mask
-        Return returnvalue
+        Return mask
     End Function
     ''' <summary>
     ''' Inverse of generate_weekday_mask: ret(0) to ret(6) are the seven day bits from &amp;H1 up to
@@ -289,9 +288,8 @@ Partial Public Class main
     ''' handler again, so trimming repeats until the limit holds.
     ''' </summary>
     Private Sub console_rx_data_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles console_rx_data.TextChanged
-        Dim TextBox As TextBox = console_rx_data
-        If TextBox.Lines.Count > 100 Then
-            TextBox.Text = Mid(TextBox.Text, InStr(1, TextBox.Text, vbCrLf) + 2)
+        If console_rx_data.Lines.Count > 100 Then
+            console_rx_data.Text = Mid(console_rx_data.Text, InStr(1, console_rx_data.Text, vbCrLf) + 2)
         End If
         console_rx_data.SelectionStart = console_rx_data.Text.Length
         console_rx_data.ScrollToCaret()
