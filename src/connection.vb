@@ -214,8 +214,8 @@ Public Class connection
 
         Try
             send_uac5("exit" + vbCr)
-            ' The receive thread reads only while connected, so the answer to "exit" is never
-            ' read: that timeout must not outlast the link.
+            ' The state is already disconnected, so the answer to "exit" may go unread, and a
+            ' device that is gone sends none: the timeout or write error must not outlast the link.
             connection_state = connection_state_def.disconnected
             server.Shutdown(SocketShutdown.Both)
             server.Close()
